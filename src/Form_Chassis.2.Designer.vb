@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form_Chassis
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents pd1size As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
@@ -63,4 +79,30 @@ Partial Class Form_Chassis
     Friend WithEvents blade6 As System.Windows.Forms.Panel
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ComputeModuleConfiguration As System.Windows.Forms.GroupBox
+    Friend WithEvents blade_slot As System.Windows.Forms.ComboBox
+    Friend WithEvents blade_model As System.Windows.Forms.ComboBox
+    Friend WithEvents blade_processor As System.Windows.Forms.ComboBox
+    Friend WithEvents blade_processor_quantity As System.Windows.Forms.ComboBox
+    Friend WithEvents blade_memory_model As System.Windows.Forms.ComboBox
+    Friend WithEvents blade_memory_quantity As System.Windows.Forms.ComboBox
+    Friend WithEvents mezz_card As System.Windows.Forms.ComboBox
+    Friend WithEvents blade_add As System.Windows.Forms.Button
+    Friend WithEvents blade_remove As System.Windows.Forms.Button
+    Friend WithEvents core As System.Windows.Forms.Label
+    Friend WithEvents requirement As System.Windows.Forms.Label
+    Friend WithEvents Clear As System.Windows.Forms.Button
+    Friend WithEvents add_storage As System.Windows.Forms.Button
+    Friend WithEvents TxtProcessorPower2 As System.Windows.Forms.TextBox
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents TabControlArray1 As Microsoft.VisualBasic.Compatibility.VB6.TabControlArray
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
 End Class

@@ -84,6 +84,7 @@ Partial Class Form_Chassis
         Me.menu_help_tips = New System.Windows.Forms.ToolStripMenuItem
         Me.menu_help_about = New System.Windows.Forms.ToolStripMenuItem
         Me.tool_tip_blade = New System.Windows.Forms.ToolTip(Me.components)
+        Me.tool_tip_export = New System.Windows.Forms.ToolTip(Me.components)
         Me.ComputeModuleConfiguration = New System.Windows.Forms.GroupBox
         Me.core = New System.Windows.Forms.Label
         Me.blade_memory_model = New System.Windows.Forms.ComboBox
@@ -768,6 +769,7 @@ Partial Class Form_Chassis
         '
         'MenuStrip1
         '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menu_file, Me.menu_tools, Me.menu_help})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1008, 24)

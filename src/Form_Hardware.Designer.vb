@@ -203,7 +203,7 @@ Partial Class Form_Hardware
         '
         'MAXPOWERWDataGridViewTextBoxColumn
         '
-        Me.MAXPOWERWDataGridViewTextBoxColumn.DataPropertyName = "MAX POWER (W)"
+        Me.MAXPOWERWDataGridViewTextBoxColumn.DataPropertyName = "POWER (W)"
         Me.MAXPOWERWDataGridViewTextBoxColumn.HeaderText = "MAX POWER (W)"
         Me.MAXPOWERWDataGridViewTextBoxColumn.Name = "MAXPOWERWDataGridViewTextBoxColumn"
         '
@@ -265,7 +265,7 @@ Partial Class Form_Hardware
         '
         'DataGridViewTextBoxColumn7
         '
-        Me.DataGridViewTextBoxColumn7.DataPropertyName = "MAX POWER (W)"
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "POWER (W)"
         Me.DataGridViewTextBoxColumn7.HeaderText = "MAX POWER (W)"
         Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
         '
@@ -321,7 +321,7 @@ Partial Class Form_Hardware
         '
         'DataGridViewTextBoxColumn12
         '
-        Me.DataGridViewTextBoxColumn12.DataPropertyName = "MAX POWER (W)"
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "POWER (W)"
         Me.DataGridViewTextBoxColumn12.HeaderText = "MAX POWER (W)"
         Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
         '
@@ -377,7 +377,7 @@ Partial Class Form_Hardware
         '
         'DataGridViewTextBoxColumn17
         '
-        Me.DataGridViewTextBoxColumn17.DataPropertyName = "MAX POWER (W)"
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "POWER (W)"
         Me.DataGridViewTextBoxColumn17.HeaderText = "MAX POWER (W)"
         Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
         '
@@ -433,13 +433,13 @@ Partial Class Form_Hardware
         '
         'DataGridViewTextBoxColumn21
         '
-        Me.DataGridViewTextBoxColumn21.DataPropertyName = "MAX POWER (W)"
+        Me.DataGridViewTextBoxColumn21.DataPropertyName = "POWER (W)"
         Me.DataGridViewTextBoxColumn21.HeaderText = "MAX POWER (W)"
         Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
         '
         'IOMODULESBindingSource
         '
-        Me.IOMODULESBindingSource.DataMember = "IO MODULES"
+        Me.IOMODULESBindingSource.DataMember = "ETHERNET"
         Me.IOMODULESBindingSource.DataSource = Me.HardwareDataSet
         '
         'page_hba
@@ -489,7 +489,7 @@ Partial Class Form_Hardware
         '
         'DataGridViewTextBoxColumn26
         '
-        Me.DataGridViewTextBoxColumn26.DataPropertyName = "MAX POWER (W)"
+        Me.DataGridViewTextBoxColumn26.DataPropertyName = "POWER (W)"
         Me.DataGridViewTextBoxColumn26.HeaderText = "MAX POWER (W)"
         Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
         '

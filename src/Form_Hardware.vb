@@ -14,7 +14,7 @@ Public Class Form_Hardware
     Private Sub ExitHardwareConfigToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitHardwareConfigToolStripMenuItem.Click
 
         'prompt to save the data if it's already been edited        
-        If Form_Chassis.function_null(HardwareDataSet.GetChanges(), 0, False) = 0 Then
+        If clsDatabase.function_null(HardwareDataSet.GetChanges(), 0, False) = 0 Then
             Me.Close()
             Exit Sub
         End If

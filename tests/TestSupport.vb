@@ -1,0 +1,53 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' How the tests start the program and act as its user: the main window on a fresh copy of the
+''' sample catalogue, clicks on the chassis picture, and answers to the windows that it opens modally.
+''' </summary>
+Module TestSupport
+
+    ' The main window as the program creates it, in a folder of its own that holds a fresh copy of
+    ' hardware.mdb and is the working folder, as the program expects.
+    Function NewChassis() As Form_Chassis
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "hardware.mdb"), Path.Combine(folder, "hardware.mdb"))
+        Directory.SetCurrentDirectory(folder)
+        Dim chassis As New Form_Chassis
+        chassis.Show()
+        Application.DoEvents()
+        Return chassis
+    End Function
+
+    ' Once the next modal window is up, answers it on the UI thread as a user would.
+    Sub WhenModal(ByVal answer As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim modal As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
+                                   If modal Is Nothing Then Return
+                                   timer.Stop()
+                                   answer(modal)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ' Once the next modal window is up, clicks its button of that text (a message box's Yes, a dialog's Save).
+    Sub WhenModalClick(ByVal buttonText As String)
+        WhenModal(Sub(modal) AllControls(modal).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = buttonText).PerformClick())
+    End Sub
+
+    Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ' A left click on a slot of the chassis picture.
+    Sub ClickSlot(ByVal slot As Control)
+        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(slot, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    ' Whether a slot shows the picture of a filled slot.
+    Function LooksFilled(ByVal slot As Control) As Boolean
+        Return CType(slot.BackgroundImage, Bitmap).GetPixel(0, 0).ToArgb() = Color.SteelBlue.ToArgb()
+    End Function
+
+End Module
