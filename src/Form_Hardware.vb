@@ -9,6 +9,15 @@ Public Class Form_Hardware
         Me.HARD_DISKSTableAdapter.Fill(Me.HardwareDataSet.HARD_DISKS)
         Me.BLADESTableAdapter.Fill(Me.HardwareDataSet.BLADES)
 
+        'under Mono a grid bound before its table is filled shows only the row it began for a new entry:
+        'drop that row and bind the grid again, so that it shows the table's rows
+        For Each grid As DataGridView In New DataGridView() {DataGridView_blade, DataGridView_hdd, DataGridView_processors, DataGridView_memory, DataGridView_io, DataGridView_hba, DataGridView_psu}
+            Dim rows As BindingSource = CType(grid.DataSource, BindingSource)
+            rows.CancelEdit()
+            grid.DataSource = Nothing
+            grid.DataSource = rows
+        Next
+
     End Sub
 
     Private Sub ExitHardwareConfigToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitHardwareConfigToolStripMenuItem.Click

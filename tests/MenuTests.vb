@@ -28,10 +28,11 @@ Public Class MenuTests
     ' Opens the editor from the main window, edits its blades as a user would in its grid, and closes it
     ' through File > Close Editor, answering its question with answer.
     Private Sub EditBlades(ByVal chassis As Form_Chassis, ByVal answer As String)
-        Dim opened As Form = Nothing, owner As Form = Nothing
+        Dim opened As Form = Nothing, owner As Form = Nothing, bladesShown As Integer
         WhenModal(Sub(editor)
                       opened = editor
                       owner = editor.Owner
+                      bladesShown = CType(editor, Form_Hardware).DataGridView_blade.Rows.Cast(Of DataGridViewRow).Count(Function(row) Not row.IsNewRow)
                       Dim blades As hardwareDataSet.BLADESDataTable = CType(editor, Form_Hardware).HardwareDataSet.BLADES
                       blades.FindByMODEL("CM-2S-8D")._POWER__W_ = 95
                       blades.FindByMODEL("CM-2S-12D").Delete()
@@ -42,6 +43,7 @@ Public Class MenuTests
         chassis.menu_tools_config.PerformClick()
         Assert.IsType(Of Form_Hardware)(opened)
         Assert.Same(chassis, owner)
+        Assert.Equal(2, bladesShown)
     End Sub
 
     <Fact>
