@@ -4,6 +4,9 @@ Public Class clsDatabase
     Dim dbCommand As System.Data.OleDb.OleDbCommand
     Dim savedPath As String
 
+    'the catalogue that every lookup, and every TableAdapter, reads
+    Friend Const connection_string As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=hardware.mdb ;User Id=admin;Password=;"
+
     ''' <summary>
     ''' The connection is opened once here and stays open for the object's lifetime; every lookup
     ''' below reuses it until dbClose is called.
@@ -14,7 +17,7 @@ Public Class clsDatabase
 
         ' Data Source is a relative path, so the file is looked up against the process's current
         ' working directory, which may differ from the executable's folder.
-        dbConn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=hardware.mdb ;User Id=admin;Password=;"
+        dbConn.ConnectionString = connection_string
         'provider info has numbers 3 numbers in current provider 4.0 though MSaccess has version 2000, 2002...etc
 
         dbConn.Open()

@@ -20,7 +20,7 @@ Namespace hardwareDataSetTableAdapters
             Get
                 If _connection Is Nothing Then
                     _connection = New System.Data.OleDb.OleDbConnection
-                    _connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=hardware.mdb ;User Id=admin;Password=;"
+                    _connection.ConnectionString = clsDatabase.connection_string
                 End If
                 Return _connection
             End Get

@@ -4,17 +4,6 @@
 ''' </summary>
 Public Class CalculationTests
 
-    Private Sub FitBlade(ByVal chassis As Form_Chassis, ByVal slot As Integer, ByVal model As String, ByVal processor As String, ByVal processors As Integer, ByVal memory As String, ByVal dimms As Integer, ByVal mezzanine As String)
-        chassis.blade_slot.SelectedItem = slot
-        chassis.blade_model.SelectedValue = model
-        chassis.blade_processor.SelectedValue = processor
-        chassis.blade_processor_quantity.SelectedItem = processors
-        chassis.blade_memory_model.SelectedValue = memory
-        chassis.blade_memory_quantity.SelectedItem = dimms
-        chassis.mezz_card.SelectedValue = mezzanine
-        chassis.blade_add.PerformClick()
-    End Sub
-
     ' 90 + 150 (two processors) + 4 x 5 + 8 = 268 W, and 110 + 65 (one processor) + 6 x 7 + 10 = 227 W
     Private Sub FitTwoBlades(ByVal chassis As Form_Chassis)
         FitBlade(chassis, 1, "CM-2S-8D", "CPU-QC-2.33", 2, "DIMM-2GB", 4, "MEZZ-GBE-2P")

@@ -19,14 +19,7 @@ Public Class ChassisTests
     <Fact>
     Public Sub AddModule_FitsTheChosenValuesIntoTheChosenSlot_AndRemoveEmptiesIt()
         Using chassis As Form_Chassis = NewChassis()
-            chassis.blade_slot.SelectedItem = 2
-            chassis.blade_model.SelectedValue = "CM-2S-12D"
-            chassis.blade_processor.SelectedValue = "CPU-DC-3.00"
-            chassis.blade_processor_quantity.SelectedItem = 2
-            chassis.blade_memory_model.SelectedValue = "DIMM-4GB"
-            chassis.blade_memory_quantity.SelectedItem = 6
-            chassis.mezz_card.SelectedValue = "MEZZ-FC-2P"
-            chassis.blade_add.PerformClick()
+            FitBlade(chassis, 2, "CM-2S-12D", "CPU-DC-3.00", 2, "DIMM-4GB", 6, "MEZZ-FC-2P")
             Assert.Equal("CM-2S-12D", chassis.slot_blade_model(2))
             Assert.Equal("CPU-DC-3.00", chassis.slot_blade_processor(2))
             Assert.Equal(2, chassis.slot_blade_processor_quantity(2))

@@ -45,6 +45,18 @@ Module TestSupport
         GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(slot, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
+    ' Fits a compute module with these values, chosen beside it, into a slot through Add Module.
+    Sub FitBlade(ByVal chassis As Form_Chassis, ByVal slot As Integer, ByVal model As String, ByVal processor As String, ByVal processors As Integer, ByVal memory As String, ByVal dimms As Integer, ByVal mezzanine As String)
+        chassis.blade_slot.SelectedItem = slot
+        chassis.blade_model.SelectedValue = model
+        chassis.blade_processor.SelectedValue = processor
+        chassis.blade_processor_quantity.SelectedItem = processors
+        chassis.blade_memory_model.SelectedValue = memory
+        chassis.blade_memory_quantity.SelectedItem = dimms
+        chassis.mezz_card.SelectedValue = mezzanine
+        chassis.blade_add.PerformClick()
+    End Sub
+
     ' Whether a slot shows the picture of a filled slot.
     Function LooksFilled(ByVal slot As Control) As Boolean
         Return CType(slot.BackgroundImage, Bitmap).GetPixel(0, 0).ToArgb() = Color.SteelBlue.ToArgb()
