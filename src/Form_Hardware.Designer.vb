@@ -95,6 +95,7 @@ Partial Class Form_Hardware
         Me.MEMORYTableAdapter = New Mod_Server_Power.hardwareDataSetTableAdapters.MEMORYTableAdapter
         Me.HBA_MODULESTableAdapter = New Mod_Server_Power.hardwareDataSetTableAdapters.HBA_MODULESTableAdapter
         Me.POWER_SUPPLYTableAdapter = New Mod_Server_Power.hardwareDataSetTableAdapters.POWER_SUPPLYTableAdapter
+        Me.ETHERNETTableAdapter = New Mod_Server_Power.hardwareDataSetTableAdapters.ETHERNETTableAdapter
         Me.TabControl1.SuspendLayout()
         Me.page_blade.SuspendLayout()
         CType(Me.DataGridView_blade, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -589,6 +590,10 @@ Partial Class Form_Hardware
         '
         Me.POWER_SUPPLYTableAdapter.ClearBeforeFill = True
         '
+        'ETHERNETTableAdapter
+        '
+        Me.ETHERNETTableAdapter.ClearBeforeFill = True
+        '
         'Form_Hardware
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -662,6 +667,7 @@ Partial Class Form_Hardware
     Friend WithEvents DataGridView_psu As System.Windows.Forms.DataGridView
     Friend WithEvents POWERSUPPLYBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents POWER_SUPPLYTableAdapter As Mod_Server_Power.hardwareDataSetTableAdapters.POWER_SUPPLYTableAdapter
+    Friend WithEvents ETHERNETTableAdapter As Mod_Server_Power.hardwareDataSetTableAdapters.ETHERNETTableAdapter
     Friend WithEvents MODELDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SOCKETSDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DIMMSLOTSDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -1,6 +1,16 @@
 Public Class Form_Hardware
 
+    Private grids() As DataGridView
+
     Private Sub hardware_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'under Mono a grid that is bound while its table fills shows only the row it began for a new entry,
+        'and Tab in that row fails: fill the tables with the grids unbound
+        grids = New DataGridView() {DataGridView_blade, DataGridView_hdd, DataGridView_processors, DataGridView_memory, DataGridView_io, DataGridView_hba, DataGridView_psu}
+        Dim sources() As Object = Array.ConvertAll(grids, Function(grid) grid.DataSource)
+        For Each grid As DataGridView In grids
+            grid.DataSource = Nothing
+        Next
+
         'fill in all the tables
         Me.POWER_SUPPLYTableAdapter.Fill(Me.HardwareDataSet.POWER_SUPPLY)
         Me.HBA_MODULESTableAdapter.Fill(Me.HardwareDataSet.HBA_MODULES)
@@ -8,19 +18,23 @@ Public Class Form_Hardware
         Me.PROCESSORSTableAdapter.Fill(Me.HardwareDataSet.PROCESSORS)
         Me.HARD_DISKSTableAdapter.Fill(Me.HardwareDataSet.HARD_DISKS)
         Me.BLADESTableAdapter.Fill(Me.HardwareDataSet.BLADES)
+        Me.ETHERNETTableAdapter.Fill(Me.HardwareDataSet.ETHERNET)
 
-        'under Mono a grid bound before its table is filled shows only the row it began for a new entry:
-        'drop that row and bind the grid again, so that it shows the table's rows
-        For Each grid As DataGridView In New DataGridView() {DataGridView_blade, DataGridView_hdd, DataGridView_processors, DataGridView_memory, DataGridView_io, DataGridView_hba, DataGridView_psu}
-            Dim rows As BindingSource = CType(grid.DataSource, BindingSource)
-            rows.CancelEdit()
-            grid.DataSource = Nothing
-            grid.DataSource = rows
+        For i As Integer = 0 To grids.Length - 1
+            grids(i).DataSource = sources(i)
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then
+                AddHandler grids(i).CellEnter, AddressOf grid_CellEnter
+                AddHandler grids(i).MouseDown, AddressOf grid_MouseDown
+                AddHandler grids(i).Leave, AddressOf grid_Leave
+            End If
         Next
 
     End Sub
 
     Private Sub ExitHardwareConfigToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitHardwareConfigToolStripMenuItem.Click
+
+        'end a row begun for Mono's new-row fault (below), so that its changes count
+        Array.ForEach(grids, Sub(grid) grid_Leave(grid, e))
 
         'prompt to save the data if it's already been edited        
         If clsDatabase.function_null(HardwareDataSet.GetChanges(), 0, False) = 0 Then
@@ -73,5 +87,33 @@ Public Class Form_Hardware
 
     End Sub
 
+    'Mono's DataGridView begins two rows when a user enters a grid's new (*) row, and commits the first
+    'with no MODEL, which ends the program (mono/mono#12017). Under Mono the form begins that row itself
+    'through the grid's BindingSource instead, with the grid's own new row off until the row is left.
+    Private Sub grid_CellEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        If e.RowIndex <> grid.NewRowIndex OrElse grid.Rows.Count <= CType(grid.DataSource, BindingSource).Count Then Exit Sub
+        grid.AllowUserToAddRows = False
+        CType(grid.DataSource, BindingSource).AddNew()
+        grid.CurrentCell = grid(e.ColumnIndex, grid.Rows.Count - 1)
+    End Sub
+
+    'a mouse-down on another row leaves the row begun above
+    Private Sub grid_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        If grid.HitTest(e.X, e.Y).RowIndex <> grid.Rows.Count - 1 Then grid_Leave(grid, e)
+    End Sub
+
+    'ends the row begun above: kept with a MODEL, dropped without one
+    Private Sub grid_Leave(ByVal sender As Object, ByVal e As EventArgs)
+        Dim grid As DataGridView = CType(sender, DataGridView)
+        If grid.AllowUserToAddRows Then Exit Sub
+        Dim rows As BindingSource = CType(grid.DataSource, BindingSource)
+        grid.EndEdit()
+        If CType(rows.Current, DataRowView)("MODEL").ToString() = "" Then rows.CancelEdit() Else rows.EndEdit()
+        'Mono shows a committed row twice until the grid's rows are read again
+        grid.AllowUserToAddRows = True
+        rows.ResetBindings(False)
+    End Sub
 
 End Class

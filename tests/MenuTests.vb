@@ -25,36 +25,44 @@ Public Class MenuTests
         End Using
     End Sub
 
-    ' Opens the editor from the main window, edits its blades as a user would in its grid, and closes it
-    ' through File > Close Editor, answering its question with answer.
-    Private Sub EditBlades(ByVal chassis As Form_Chassis, ByVal answer As String)
-        Dim opened As Form = Nothing, owner As Form = Nothing, bladesShown As Integer
-        WhenModal(Sub(editor)
+    ' Opens the editor from the main window, edits its blades and disks in its grids as a user would, and
+    ' closes it through File > Close Editor, answering its question with answer. The new blade row gets the
+    ' cells given, and is left by a click on the first row; the new disk row is still open at the close.
+    Private Sub EditCatalogue(ByVal chassis As Form_Chassis, ByVal answer As String, ByVal ParamArray newBlade() As String)
+        Dim opened As Form = Nothing, owner As Form = Nothing, bladesShown, ioShown As Integer
+        WhenModal(Sub(modal)
+                      Dim editor As Form_Hardware = CType(modal, Form_Hardware)
                       opened = editor
                       owner = editor.Owner
-                      bladesShown = CType(editor, Form_Hardware).DataGridView_blade.Rows.Cast(Of DataGridViewRow).Count(Function(row) Not row.IsNewRow)
-                      Dim blades As hardwareDataSet.BLADESDataTable = CType(editor, Form_Hardware).HardwareDataSet.BLADES
+                      bladesShown = editor.DataGridView_blade.Rows.Cast(Of DataGridViewRow).Count(Function(row) Not row.IsNewRow)
+                      ioShown = editor.HardwareDataSet.ETHERNET.Count
+                      Dim blades As hardwareDataSet.BLADESDataTable = editor.HardwareDataSet.BLADES
                       blades.FindByMODEL("CM-2S-8D")._POWER__W_ = 95
                       blades.FindByMODEL("CM-2S-12D").Delete()
-                      blades.AddBLADESRow("CM-4S-16D", 4, "16", "2", 150)
+                      TypeNewRow(editor.DataGridView_blade, newBlade)
+                      ClickCell(editor.DataGridView_blade, 0, 0)
+                      editor.TabControl1.SelectedTab = editor.page_hdd
+                      TypeNewRow(editor.DataGridView_hdd, "MODEL", "HDD-600GB-10K", "POWER (W)", "18")
                       WhenModalClick(answer)
-                      CType(editor, Form_Hardware).ExitHardwareConfigToolStripMenuItem.PerformClick()
+                      editor.ExitHardwareConfigToolStripMenuItem.PerformClick()
                   End Sub)
         chassis.menu_tools_config.PerformClick()
         Assert.IsType(Of Form_Hardware)(opened)
         Assert.Same(chassis, owner)
         Assert.Equal(2, bladesShown)
+        Assert.Equal(2, ioShown)
     End Sub
 
     <Fact>
-    Public Sub ConfigureHardware_SavesTheEditedAddedAndDeletedBlades_AndTheMainWindowListsThem()
+    Public Sub ConfigureHardware_SavesTheEditedAddedAndDeletedModels_AndTheMainWindowListsThem()
         Using chassis As Form_Chassis = NewChassis()
-            EditBlades(chassis, "Yes")
+            EditCatalogue(chassis, "Yes", "MODEL", "CM-4S-16D", "SOCKETS", "4", "DIMM SLOTS", "16", "EXPANSION SLOTS", "2", "POWER (W)", "150")
 
             Dim catalogue As New clsDatabase
             Assert.Equal(95, CInt(catalogue.getBlade("CM-2S-8D")("POWER (W)")))
             Assert.Null(catalogue.getBlade("CM-2S-12D"))
-            Assert.Equal(150, CInt(catalogue.getBlade("CM-4S-16D")("POWER (W)")))
+            Assert.Equal({4, 150}, {CInt(catalogue.getBlade("CM-4S-16D")("SOCKETS")), CInt(catalogue.getBlade("CM-4S-16D")("POWER (W)"))})
+            Assert.Equal(18, CInt(catalogue.getHdd("HDD-600GB-10K")("POWER (W)")))
             catalogue.dbClose()
             Assert.Equal({"CM-2S-8D", "CM-4S-16D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
             Assert.Equal(4, chassis.blade_processor_quantity.Items.Count)
@@ -62,14 +70,24 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub ConfigureHardware_DropsANewRowLeftWithNoModel()
+        Using chassis As Form_Chassis = NewChassis()
+            EditCatalogue(chassis, "Yes", "POWER (W)", "150")
+
+            Assert.Equal({"CM-2S-8D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ConfigureHardware_NotSaved_LeavesTheCatalogueAsItWas()
         Using chassis As Form_Chassis = NewChassis()
-            EditBlades(chassis, "No")
+            EditCatalogue(chassis, "No", "MODEL", "CM-4S-16D", "POWER (W)", "150")
 
             Dim catalogue As New clsDatabase
             Assert.Equal(90, CInt(catalogue.getBlade("CM-2S-8D")("POWER (W)")))
             Assert.NotNull(catalogue.getBlade("CM-2S-12D"))
             Assert.Null(catalogue.getBlade("CM-4S-16D"))
+            Assert.Null(catalogue.getHdd("HDD-600GB-10K"))
             catalogue.dbClose()
         End Using
     End Sub

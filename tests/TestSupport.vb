@@ -45,6 +45,28 @@ Module TestSupport
         GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(slot, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
+    ' A click on a cell of a grid on show: the mouse-down and mouse-up that a user's click gives it.
+    Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        Dim cell As Rectangle = grid.GetCellDisplayRectangle(column, row, False)
+        For Each handler As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
+        Next
+    End Sub
+
+    ' Clicks a grid's new (*) row and types each value into the cell of the column that shows that field
+    ' (given as field, value, ...), as a user does, leaving the row open.
+    Sub TypeNewRow(ByVal grid As DataGridView, ByVal ParamArray cells() As String)
+        Application.DoEvents()
+        ClickCell(grid, 0, grid.NewRowIndex)
+        Dim row As DataGridViewRow = grid.CurrentRow
+        For i As Integer = 0 To cells.Length - 1 Step 2
+            Dim field As String = cells(i)
+            grid.CurrentCell = row.Cells.Cast(Of DataGridViewCell).First(Function(cell) cell.OwningColumn.DataPropertyName = field)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = cells(i + 1)
+        Next
+    End Sub
+
     ' Fits a compute module with these values, chosen beside it, into a slot through Add Module.
     Sub FitBlade(ByVal chassis As Form_Chassis, ByVal slot As Integer, ByVal model As String, ByVal processor As String, ByVal processors As Integer, ByVal memory As String, ByVal dimms As Integer, ByVal mezzanine As String)
         chassis.blade_slot.SelectedItem = slot
