@@ -92,9 +92,10 @@ Public Class Form_Hardware
     'through the grid's BindingSource instead, with the grid's own new row off until the row is left.
     Private Sub grid_CellEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
         Dim grid As DataGridView = CType(sender, DataGridView)
-        If e.RowIndex <> grid.NewRowIndex OrElse grid.Rows.Count <= CType(grid.DataSource, BindingSource).Count Then Exit Sub
+        Dim rows As BindingSource = CType(grid.DataSource, BindingSource)
+        If e.RowIndex <> grid.NewRowIndex OrElse grid.Rows.Count <= rows.Count Then Exit Sub
         grid.AllowUserToAddRows = False
-        CType(grid.DataSource, BindingSource).AddNew()
+        rows.AddNew()
         grid.CurrentCell = grid(e.ColumnIndex, grid.Rows.Count - 1)
     End Sub
 

@@ -50,14 +50,14 @@ Public Class CalculationTests
     End Sub
 
     <Theory>
-    <InlineData(1, "445")>
-    <InlineData(2, "515")>
+    <InlineData(1, "453")>
+    <InlineData(2, "523")>
     Public Sub Calculate_CountsOneProcessorsPowerOrTheColumnForTwo(ByVal processors As Integer, ByVal inputPower As String)
         Using chassis As Form_Chassis = NewChassis()
-            ' 270 + 90 + (80 or 150) + 1 x 5
+            ' 270 + 90 + (80 or 150) + 1 x 5 (memory) + 8 (mezzanine)
             FitBlade(chassis, 3, "CM-2S-8D", "CPU-QC-2.33", processors, "DIMM-2GB", 1, "MEZZ-GBE-2P")
             chassis.calculate.PerformClick()
-            Assert.Equal(CStr(CInt(inputPower) + 8), chassis.systempower.Text)
+            Assert.Equal(inputPower, chassis.systempower.Text)
         End Using
     End Sub
 

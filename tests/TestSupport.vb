@@ -42,14 +42,19 @@ Module TestSupport
 
     ' A left click on a slot of the chassis picture.
     Sub ClickSlot(ByVal slot As Control)
-        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(slot, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        RaiseMouse(slot, "OnMouseClick", 5, 5)
+    End Sub
+
+    ' Hands a control the left-button mouse event that its handler of that name takes, at x, y.
+    Sub RaiseMouse(ByVal target As Control, ByVal handler As String, ByVal x As Integer, ByVal y As Integer)
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
 
     ' A click on a cell of a grid on show: the mouse-down and mouse-up that a user's click gives it.
     Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
         Dim cell As Rectangle = grid.GetCellDisplayRectangle(column, row, False)
         For Each handler As String In {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 5, cell.Y + 5, 0)})
+            RaiseMouse(grid, handler, cell.X + 5, cell.Y + 5)
         Next
     End Sub
 
