@@ -33,8 +33,9 @@ Public Class Form_Hardware
 
     Private Sub ExitHardwareConfigToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitHardwareConfigToolStripMenuItem.Click
 
-        'end a row begun for Mono's new-row fault (below), so that its changes count
+        'end a row begun for Mono's new-row fault (below), so that its changes count, and show its message first
         Array.ForEach(grids, Sub(grid) grid_Leave(grid, e))
+        Application.DoEvents()
 
         'prompt to save the data if it's already been edited        
         If clsDatabase.function_null(HardwareDataSet.GetChanges(), 0, False) = 0 Then
@@ -105,16 +106,38 @@ Public Class Form_Hardware
         If grid.HitTest(e.X, e.Y).RowIndex <> grid.Rows.Count - 1 Then grid_Leave(grid, e)
     End Sub
 
-    'ends the row begun above: kept with a MODEL, dropped without one
+    'ends the row begun above: kept with a new MODEL, dropped without one or with one that the table holds
     Private Sub grid_Leave(ByVal sender As Object, ByVal e As EventArgs)
         Dim grid As DataGridView = CType(sender, DataGridView)
         If grid.AllowUserToAddRows Then Exit Sub
         Dim rows As BindingSource = CType(grid.DataSource, BindingSource)
         grid.EndEdit()
-        If CType(rows.Current, DataRowView)("MODEL").ToString() = "" Then rows.CancelEdit() Else rows.EndEdit()
+        Try
+            If CType(rows.Current, DataRowView)("MODEL").ToString() = "" Then rows.CancelEdit() Else rows.EndEdit()
+        Catch ex As ConstraintException
+            'on .NET the grid's own commit shows this message and goes on. The message waits until the click or key
+            'that left the row is done, as Mono loses the next click if it comes up in the middle of one; after it the
+            'form takes no typing until its control has the focus again
+            rows.CancelEdit()
+            BeginInvoke(New Action(Sub()
+                                       MessageBox.Show(Me, ex.Message)
+                                       ActiveControl.Focus()
+                                   End Sub))
+        End Try
         'Mono shows a committed row twice until the grid's rows are read again
         grid.AllowUserToAddRows = True
         rows.ResetBindings(False)
     End Sub
+
+    'Mono's grid also commits the row begun above when Up, Page Up, Ctrl+Home, or Shift+Tab in its first
+    'column moves the current cell off it, and nothing catches a blank or repeated MODEL there: these keys
+    'end the row first, as a click on another row does
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Dim grid As DataGridView = Array.Find(grids, Function(g) g.ContainsFocus)
+        Dim key As Keys = keyData And Keys.KeyCode
+        If grid IsNot Nothing AndAlso (key = Keys.Up OrElse key = Keys.PageUp OrElse keyData = (Keys.Control Or Keys.Home) OrElse _
+                (keyData = (Keys.Shift Or Keys.Tab) AndAlso grid.CurrentCellAddress.X = 0)) Then grid_Leave(grid, EventArgs.Empty)
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
 
 End Class

@@ -92,4 +92,51 @@ Public Class MenuTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ConfigureHardware_DownOntoTheNewRowAndUpAgain_AddsNothing_AndAnEditStillSaves()
+        Using chassis As Form_Chassis = NewChassis()
+            WhenModal(Sub(modal)
+                          Dim editor As Form_Hardware = CType(modal, Form_Hardware)
+                          editor.HardwareDataSet.BLADES.FindByMODEL("CM-2S-8D")._POWER__W_ = 95
+                          ClickCell(editor.DataGridView_blade, 0, 0)
+                          For Each key As Keys In {Keys.Down, Keys.Down, Keys.Up}
+                              PressKey(editor.DataGridView_blade, key)
+                          Next
+                          WhenModalClick("Yes")
+                          editor.ExitHardwareConfigToolStripMenuItem.PerformClick()
+                      End Sub)
+            chassis.menu_tools_config.PerformClick()
+
+            Dim catalogue As New clsDatabase
+            Assert.Equal(95, CInt(catalogue.getBlade("CM-2S-8D")("POWER (W)")))
+            catalogue.dbClose()
+            Assert.Equal({"CM-2S-8D", "CM-2S-12D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConfigureHardware_ANewRowRepeatingAModel_IsToldAndDropped_AndTheEditorGoesOn()
+        Using chassis As Form_Chassis = NewChassis()
+            Dim told As Boolean
+            WhenModal(Sub(modal)
+                          Dim editor As Form_Hardware = CType(modal, Form_Hardware)
+                          TypeNewRow(editor.DataGridView_blade, "MODEL", "CM-2S-8D", "SOCKETS", "4")
+                          WhenModal(Sub(message)
+                                        told = message IsNot editor
+                                        WhenModal(Sub()
+                                                      TypeNewRow(editor.DataGridView_blade, "MODEL", "CM-4S-16D", "POWER (W)", "150")
+                                                      WhenModalClick("Yes")
+                                                      editor.ExitHardwareConfigToolStripMenuItem.PerformClick()
+                                                  End Sub)
+                                        AllControls(message).OfType(Of Button).Single().PerformClick()
+                                    End Sub)
+                          ClickCell(editor.DataGridView_blade, 0, 0)
+                      End Sub)
+            chassis.menu_tools_config.PerformClick()
+
+            Assert.True(told)
+            Assert.Equal({"CM-2S-8D", "CM-2S-12D", "CM-4S-16D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
+        End Using
+    End Sub
+
 End Class

@@ -58,6 +58,14 @@ Module TestSupport
         Next
     End Sub
 
+    ' A key that a user presses while a control has the focus, handed on as the message loop does: to the
+    ' key handling of the control and its form first, then to the control itself.
+    Sub PressKey(ByVal target As Control, ByVal key As Keys)
+        target.Focus()
+        Dim msg As Message = Message.Create(target.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        If Not target.PreProcessMessage(msg) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {msg})
+    End Sub
+
     ' Clicks a grid's new (*) row and types each value into the cell of the column that shows that field
     ' (given as field, value, ...), as a user does, leaving the row open.
     Sub TypeNewRow(ByVal grid As DataGridView, ByVal ParamArray cells() As String)
