@@ -7,7 +7,7 @@ Public Class ChassisTests
     Public Sub Start_ShowsMenusAndListsTheCataloguesModels()
         Using chassis As Form_Chassis = NewChassis()
             Assert.Equal({"File", "Tools", "Help"}, chassis.MenuStrip1.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text))
-            Assert.Equal({"CM-2S-8D", "CM-2S-12D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
+            Assert.Equal({"CM-2S-8D", "CM-2S-12D"}, ListedBlades(chassis))
             Assert.Equal("CM-2S-8D", chassis.blade_model.Text)
             Assert.Equal("PSU-1000W", chassis.psu_model.Text)
             Assert.Equal(2, chassis.blade_processor_quantity.Items.Count)

@@ -64,7 +64,7 @@ Public Class MenuTests
             Assert.Equal({4, 150}, {CInt(catalogue.getBlade("CM-4S-16D")("SOCKETS")), CInt(catalogue.getBlade("CM-4S-16D")("POWER (W)"))})
             Assert.Equal(18, CInt(catalogue.getHdd("HDD-600GB-10K")("POWER (W)")))
             catalogue.dbClose()
-            Assert.Equal({"CM-2S-8D", "CM-4S-16D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
+            Assert.Equal({"CM-2S-8D", "CM-4S-16D"}, ListedBlades(chassis))
             Assert.Equal(4, chassis.blade_processor_quantity.Items.Count)
         End Using
     End Sub
@@ -74,7 +74,7 @@ Public Class MenuTests
         Using chassis As Form_Chassis = NewChassis()
             EditCatalogue(chassis, "Yes", "POWER (W)", "150")
 
-            Assert.Equal({"CM-2S-8D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
+            Assert.Equal({"CM-2S-8D"}, ListedBlades(chassis))
         End Using
     End Sub
 
@@ -110,7 +110,7 @@ Public Class MenuTests
             Dim catalogue As New clsDatabase
             Assert.Equal(95, CInt(catalogue.getBlade("CM-2S-8D")("POWER (W)")))
             catalogue.dbClose()
-            Assert.Equal({"CM-2S-8D", "CM-2S-12D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
+            Assert.Equal({"CM-2S-8D", "CM-2S-12D"}, ListedBlades(chassis))
         End Using
     End Sub
 
@@ -128,14 +128,14 @@ Public Class MenuTests
                                                       WhenModalClick("Yes")
                                                       editor.ExitHardwareConfigToolStripMenuItem.PerformClick()
                                                   End Sub)
-                                        AllControls(message).OfType(Of Button).Single().PerformClick()
+                                        ClickButton(message, "OK")
                                     End Sub)
                           ClickCell(editor.DataGridView_blade, 0, 0)
                       End Sub)
             chassis.menu_tools_config.PerformClick()
 
             Assert.True(told)
-            Assert.Equal({"CM-2S-8D", "CM-2S-12D", "CM-4S-16D"}, chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL"))))
+            Assert.Equal({"CM-2S-8D", "CM-2S-12D", "CM-4S-16D"}, ListedBlades(chassis))
         End Using
     End Sub
 

@@ -33,7 +33,12 @@ Module TestSupport
 
     ' Once the next modal window is up, clicks its button of that text (a message box's Yes, a dialog's Save).
     Sub WhenModalClick(ByVal buttonText As String)
-        WhenModal(Sub(modal) AllControls(modal).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = buttonText).PerformClick())
+        WhenModal(Sub(modal) ClickButton(modal, buttonText))
+    End Sub
+
+    ' Clicks the button of that text in a window.
+    Sub ClickButton(ByVal window As Form, ByVal buttonText As String)
+        AllControls(window).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = buttonText).PerformClick()
     End Sub
 
     Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
@@ -91,6 +96,11 @@ Module TestSupport
         chassis.mezz_card.SelectedValue = mezzanine
         chassis.blade_add.PerformClick()
     End Sub
+
+    ' The models that the main window's compute module list offers.
+    Function ListedBlades(ByVal chassis As Form_Chassis) As IEnumerable(Of String)
+        Return chassis.blade_model.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("MODEL")))
+    End Function
 
     ' Whether a slot shows the picture of a filled slot.
     Function LooksFilled(ByVal slot As Control) As Boolean
