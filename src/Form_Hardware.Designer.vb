@@ -526,6 +526,30 @@ Partial Class Form_Hardware
         Me.DataGridViewTextBoxColumn14.HeaderText = "MODEL"
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         '
+        'DataGridViewTextBoxColumn29
+        '
+        Me.DataGridViewTextBoxColumn29.DataPropertyName = "IDLE POWER (W)"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "IDLE POWER (W)"
+        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
+        '
+        'DataGridViewTextBoxColumn32
+        '
+        Me.DataGridViewTextBoxColumn32.DataPropertyName = "LOW POWER (W)"
+        Me.DataGridViewTextBoxColumn32.HeaderText = "LOW POWER (W)"
+        Me.DataGridViewTextBoxColumn32.Name = "DataGridViewTextBoxColumn32"
+        '
+        'DataGridViewTextBoxColumn30
+        '
+        Me.DataGridViewTextBoxColumn30.DataPropertyName = "AVERAGE POWER (W)"
+        Me.DataGridViewTextBoxColumn30.HeaderText = "AVERAGE POWER (W)"
+        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
+        '
+        'DataGridViewTextBoxColumn31
+        '
+        Me.DataGridViewTextBoxColumn31.DataPropertyName = "POWER (W)"
+        Me.DataGridViewTextBoxColumn31.HeaderText = "MAX POWER (W)"
+        Me.DataGridViewTextBoxColumn31.Name = "DataGridViewTextBoxColumn31"
+        '
         'POWERSUPPLYBindingSource
         '
         Me.POWERSUPPLYBindingSource.DataMember = "POWER SUPPLY"

@@ -28,14 +28,18 @@ Public Class MenuTests
     ' Opens the editor from the main window, edits its blades and disks in its grids as a user would, and
     ' closes it through File > Close Editor, answering its question with answer. The new blade row gets the
     ' cells given, and is left by a click on the first row; the new disk row is still open at the close.
+    ' On the way it reads what the grids show: the blades, the I/O modules, and PSU-1000W's MAX POWER (W).
     Private Sub EditCatalogue(ByVal chassis As Form_Chassis, ByVal answer As String, ByVal ParamArray newBlade() As String)
-        Dim opened As Form = Nothing, owner As Form = Nothing, bladesShown, ioShown As Integer
+        Dim opened As Form = Nothing, owner As Form = Nothing, bladesShown, ioShown As Integer, psuMaxShown As Object = Nothing
         WhenModal(Sub(modal)
                       Dim editor As Form_Hardware = CType(modal, Form_Hardware)
                       opened = editor
                       owner = editor.Owner
                       bladesShown = editor.DataGridView_blade.Rows.Cast(Of DataGridViewRow).Count(Function(row) Not row.IsNewRow)
                       ioShown = editor.HardwareDataSet.ETHERNET.Count
+                      Dim psu As DataGridView = editor.DataGridView_psu
+                      Dim maxPower As DataGridViewColumn = psu.Columns.Cast(Of DataGridViewColumn).Single(Function(column) column.HeaderText = "MAX POWER (W)")
+                      psuMaxShown = psu.Rows.Cast(Of DataGridViewRow).Single(Function(row) CStr(row.Cells(0).Value) = "PSU-1000W").Cells(maxPower.Index).FormattedValue
                       Dim blades As hardwareDataSet.BLADESDataTable = editor.HardwareDataSet.BLADES
                       blades.FindByMODEL("CM-2S-8D")._POWER__W_ = 95
                       blades.FindByMODEL("CM-2S-12D").Delete()
@@ -51,6 +55,7 @@ Public Class MenuTests
         Assert.Same(chassis, owner)
         Assert.Equal(2, bladesShown)
         Assert.Equal(2, ioShown)
+        Assert.Equal("1000", psuMaxShown)
     End Sub
 
     <Fact>
