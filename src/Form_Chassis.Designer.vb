@@ -641,6 +641,7 @@ Partial Class Form_Chassis
         '
         'contextmenu_io
         '
+        Me.contextmenu_io.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextmenu_io_add, Me.contextmenu_io_remove})
         Me.contextmenu_io.Name = "contextmenu_io"
         Me.contextmenu_io.Size = New System.Drawing.Size(61, 4)
         '
@@ -664,7 +665,7 @@ Partial Class Form_Chassis
         '
         'contextmenu_storage
         '
-        Me.contextmenu_storage.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextmenu_io_add, Me.contextmenu_io_remove})
+        Me.contextmenu_storage.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextmenu_storage_add})
         Me.contextmenu_storage.Name = "contextmenu_storage"
         Me.contextmenu_storage.Size = New System.Drawing.Size(182, 48)
         '

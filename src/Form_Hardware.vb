@@ -49,21 +49,21 @@ Public Class Form_Hardware
         If msg = Windows.Forms.DialogResult.Yes Then
             'edit the database
             Try
-                ' Only blade and disk rows are written. Blades go first, so a blade failure skips
-                ' the disks.
+                ' Every page's rows are written, blades first, and each row is accepted once it is
+                ' written, so a failure leaves only the edits not yet written.
                 function_update_bladetable()
                 function_update_hddtable()
+                For Each adapter As hardwareDataSetTableAdapters.TableAdapterBase In New hardwareDataSetTableAdapters.TableAdapterBase() _
+                        {PROCESSORSTableAdapter, MEMORYTableAdapter, ETHERNETTableAdapter, HBA_MODULESTableAdapter, POWER_SUPPLYTableAdapter}
+                    adapter.Update(HardwareDataSet)
+                Next
 
-                ' Update worked on a copy from GetChanges, so the form's own rows stay modified
-                ' until they are accepted here.
                 HardwareDataSet.AcceptChanges()
                 Me.Close()
             Catch ex As Exception
 
-                ' Any failure from either update drops every unsaved edit in memory, even blade
-                ' rows already written, and the form still closes.
-                HardwareDataSet.RejectChanges()
-                Me.Close()
+                ' A failure is shown, and the editor stays open with the edits not yet written.
+                MessageBox.Show(ex.Message, "SAVE FAILED", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         Else
@@ -74,8 +74,11 @@ Public Class Form_Hardware
     Private Sub function_update_bladetable()
         'commit changes to the database
         Me.BLADESTableAdapter.Connection.Open()
-        Me.BLADESTableAdapter.Update(CType(Me.HardwareDataSet.GetChanges(), hardwareDataSet))
-        Me.BLADESTableAdapter.Connection.Close()
+        Try
+            Me.BLADESTableAdapter.Update(Me.HardwareDataSet)
+        Finally
+            Me.BLADESTableAdapter.Connection.Close()
+        End Try
 
     End Sub
 
@@ -83,8 +86,11 @@ Public Class Form_Hardware
 
         'update the hard disks database table
         Me.HARD_DISKSTableAdapter.Connection.Open()
-        Me.HARD_DISKSTableAdapter.Update(CType(Me.HardwareDataSet.GetChanges(), hardwareDataSet))
-        Me.HARD_DISKSTableAdapter.Connection.Close()
+        Try
+            Me.HARD_DISKSTableAdapter.Update(Me.HardwareDataSet)
+        Finally
+            Me.HARD_DISKSTableAdapter.Connection.Close()
+        End Try
 
     End Sub
 

@@ -1,7 +1,7 @@
 Namespace hardwareDataSetTableAdapters
 
     ''' <summary>
-    ''' What the catalogue's TableAdapters share: each reads one table of hardware.mdb through
+    ''' What the catalogue's TableAdapters share: each reads and writes one table of hardware.mdb through
     ''' System.Data.OleDb, on the connection string that clsDatabase uses.
     ''' </summary>
     Public MustInherit Class TableAdapterBase
@@ -36,10 +36,11 @@ Namespace hardwareDataSetTableAdapters
         End Function
 
         ''' <summary>
-        ''' Writes the table's added, edited and deleted rows, each keyed on its MODEL as it was read,
-        ''' and returns how many rows of hardware.mdb changed. The connection is left as it was found.
+        ''' Writes the table's added, edited and deleted rows, each keyed on its MODEL as it was read and
+        ''' accepted once written, and returns how many rows of hardware.mdb changed. The connection is
+        ''' left as it was found.
         ''' </summary>
-        Protected Function UpdateTable(ByVal dataSet As DataSet) As Integer
+        Public Function Update(ByVal dataSet As hardwareDataSet) As Integer
             Dim table As DataTable = dataSet.Tables(tableName)
             Dim columns As New List(Of String)
             For Each column As DataColumn In table.Columns
@@ -50,31 +51,35 @@ Namespace hardwareDataSetTableAdapters
                 Connection.Open()
             End If
             Dim changed As Integer = 0
-            For Each row As DataRow In table.Rows
-                Dim command As System.Data.OleDb.OleDbCommand = Connection.CreateCommand
-                Select Case row.RowState
-                    Case DataRowState.Added
-                        command.CommandText = "INSERT INTO [" & tableName & "] (" & String.Join(", ", columns) & ") VALUES (" & String.Join(", ", Enumerable.Repeat("?", columns.Count)) & ")"
-                    Case DataRowState.Modified
-                        command.CommandText = "UPDATE [" & tableName & "] SET " & String.Join(" = ?, ", columns) & " = ? WHERE [MODEL] = ?"
-                    Case DataRowState.Deleted
-                        command.CommandText = "DELETE FROM [" & tableName & "] WHERE [MODEL] = ?"
-                    Case Else
-                        Continue For
-                End Select
-                If row.RowState <> DataRowState.Deleted Then
-                    For Each column As DataColumn In table.Columns
-                        command.Parameters.AddWithValue("@" & column.ColumnName, row(column))
-                    Next
+            Try
+                For Each row As DataRow In table.Rows.Cast(Of DataRow).ToArray()
+                    Dim command As System.Data.OleDb.OleDbCommand = Connection.CreateCommand
+                    Select Case row.RowState
+                        Case DataRowState.Added
+                            command.CommandText = "INSERT INTO [" & tableName & "] (" & String.Join(", ", columns) & ") VALUES (" & String.Join(", ", Enumerable.Repeat("?", columns.Count)) & ")"
+                        Case DataRowState.Modified
+                            command.CommandText = "UPDATE [" & tableName & "] SET " & String.Join(" = ?, ", columns) & " = ? WHERE [MODEL] = ?"
+                        Case DataRowState.Deleted
+                            command.CommandText = "DELETE FROM [" & tableName & "] WHERE [MODEL] = ?"
+                        Case Else
+                            Continue For
+                    End Select
+                    If row.RowState <> DataRowState.Deleted Then
+                        For Each column As DataColumn In table.Columns
+                            command.Parameters.AddWithValue("@" & column.ColumnName, row(column))
+                        Next
+                    End If
+                    If row.RowState <> DataRowState.Added Then
+                        command.Parameters.AddWithValue("@Original_MODEL", row("MODEL", DataRowVersion.Original))
+                    End If
+                    changed += command.ExecuteNonQuery()
+                    row.AcceptChanges()
+                Next
+            Finally
+                If wasClosed Then
+                    Connection.Close()
                 End If
-                If row.RowState <> DataRowState.Added Then
-                    command.Parameters.AddWithValue("@Original_MODEL", row("MODEL", DataRowVersion.Original))
-                End If
-                changed += command.ExecuteNonQuery()
-            Next
-            If wasClosed Then
-                Connection.Close()
-            End If
+            End Try
             Return changed
         End Function
 
@@ -87,10 +92,6 @@ Namespace hardwareDataSetTableAdapters
             MyBase.New("BLADES")
         End Sub
 
-        Public Function Update(ByVal dataSet As hardwareDataSet) As Integer
-            Return UpdateTable(dataSet)
-        End Function
-
     End Class
 
     Public Class HARD_DISKSTableAdapter
@@ -99,10 +100,6 @@ Namespace hardwareDataSetTableAdapters
         Public Sub New()
             MyBase.New("HARD DISKS")
         End Sub
-
-        Public Function Update(ByVal dataSet As hardwareDataSet) As Integer
-            Return UpdateTable(dataSet)
-        End Function
 
     End Class
 

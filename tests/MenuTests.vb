@@ -25,9 +25,10 @@ Public Class MenuTests
         End Using
     End Sub
 
-    ' Opens the editor from the main window, edits its blades and disks in its grids as a user would, and
-    ' closes it through File > Close Editor, answering its question with answer. The new blade row gets the
-    ' cells given, and is left by a click on the first row; the new disk row is still open at the close.
+    ' Opens the editor from the main window, edits its blades and disks in its grids as a user would, sets
+    ' the first model's POWER (W) to 1 on each other page, and closes it through File > Close Editor,
+    ' answering its question with answer. The new blade row gets the cells given, and is left by a click
+    ' on the first row; the new disk row is still open at the close.
     ' On the way it reads what the grids show: the blades, the I/O modules, and PSU-1000W's MAX POWER (W).
     Private Sub EditCatalogue(ByVal chassis As Form_Chassis, ByVal answer As String, ByVal ParamArray newBlade() As String)
         Dim opened As Form = Nothing, owner As Form = Nothing, bladesShown, ioShown As Integer, psuMaxShown As Object = Nothing
@@ -43,6 +44,9 @@ Public Class MenuTests
                       Dim blades As hardwareDataSet.BLADESDataTable = editor.HardwareDataSet.BLADES
                       blades.FindByMODEL("CM-2S-8D")._POWER__W_ = 95
                       blades.FindByMODEL("CM-2S-12D").Delete()
+                      For Each table As DataTable In {editor.HardwareDataSet.PROCESSORS, editor.HardwareDataSet.MEMORY, editor.HardwareDataSet.ETHERNET, editor.HardwareDataSet.HBA_MODULES, editor.HardwareDataSet.POWER_SUPPLY}
+                          table.Rows(0)("POWER (W)") = 1
+                      Next
                       TypeNewRow(editor.DataGridView_blade, newBlade)
                       ClickCell(editor.DataGridView_blade, 0, 0)
                       editor.TabControl1.SelectedTab = editor.page_hdd
@@ -68,6 +72,7 @@ Public Class MenuTests
             Assert.Null(catalogue.getBlade("CM-2S-12D"))
             Assert.Equal({4, 150}, {CInt(catalogue.getBlade("CM-4S-16D")("SOCKETS")), CInt(catalogue.getBlade("CM-4S-16D")("POWER (W)"))})
             Assert.Equal(18, CInt(catalogue.getHdd("HDD-600GB-10K")("POWER (W)")))
+            Assert.Equal({1, 1, 1, 1, 1}, {catalogue.getProcessr("CPU-QC-2.33"), catalogue.getMemory("DIMM-2GB"), catalogue.getEthernet("SWITCH-GBE-10P"), catalogue.getExpansion("MEZZ-GBE-2P"), catalogue.getPSU("PSU-1000W")}.Select(Function(row) CInt(row("POWER (W)"))))
             catalogue.dbClose()
             Assert.Equal({"CM-2S-8D", "CM-4S-16D"}, ListedBlades(chassis))
             Assert.Equal(4, chassis.blade_processor_quantity.Items.Count)
@@ -94,6 +99,47 @@ Public Class MenuTests
             Assert.Null(catalogue.getBlade("CM-4S-16D"))
             Assert.Null(catalogue.getHdd("HDD-600GB-10K"))
             catalogue.dbClose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConfigureHardware_ASaveThatFails_IsTold_AndTheEditorStaysOpenWithTheEditsNotYetWritten()
+        Using chassis As Form_Chassis = NewChassis()
+            Dim told As String = Nothing, stillOpen As Boolean, states() As DataRowState = Nothing
+            WhenModal(Sub(modal)
+                          Dim editor As Form_Hardware = CType(modal, Form_Hardware)
+                          Dim catalogue As hardwareDataSet = editor.HardwareDataSet
+                          ' another user saves the disk model that this one adds, after the editor read the disks
+                          Dim other As New hardwareDataSet
+                          other.HARD_DISKS.Rows.Add("HDD-600GB-10K", 20)
+                          editor.HARD_DISKSTableAdapter.Update(other)
+                          Dim blade As DataRow = catalogue.BLADES.Rows.Add("CM-4S-16D", 4, "16", "2", 150)
+                          Dim disk As DataRow = catalogue.HARD_DISKS.Rows.Add("HDD-600GB-10K", 18)
+                          catalogue.MEMORY.FindByMODEL("DIMM-2GB")("POWER (W)") = 6
+                          WhenModal(Sub(question)
+                                        WhenModal(Sub(message)
+                                                      told = message.Text
+                                                      WhenModal(Sub()
+                                                                    stillOpen = editor.Visible
+                                                                    states = {blade.RowState, disk.RowState, catalogue.MEMORY.FindByMODEL("DIMM-2GB").RowState}
+                                                                    WhenModalClick("No")
+                                                                    editor.ExitHardwareConfigToolStripMenuItem.PerformClick()
+                                                                End Sub)
+                                                      ClickButton(message, "OK")
+                                                  End Sub)
+                                        ClickButton(question, "Yes")
+                                    End Sub)
+                          editor.ExitHardwareConfigToolStripMenuItem.PerformClick()
+                      End Sub)
+            chassis.menu_tools_config.PerformClick()
+
+            Assert.Equal("SAVE FAILED", told)
+            Assert.True(stillOpen)
+            Assert.Equal({DataRowState.Unchanged, DataRowState.Added, DataRowState.Modified}, states)
+            Dim written As New clsDatabase
+            Assert.NotNull(written.getBlade("CM-4S-16D"))
+            Assert.Equal(5, CInt(written.getMemory("DIMM-2GB")("POWER (W)")))
+            written.dbClose()
         End Using
     End Sub
 
