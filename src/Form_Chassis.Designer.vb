@@ -65,8 +65,8 @@ Partial Class Form_Chassis
         Me.contextmenu_psu_add_model = New System.Windows.Forms.ToolStripComboBox
         Me.contextmenu_blade = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.BLADESBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.contectmenu_blade_add = New System.Windows.Forms.ToolStripMenuItem
-        Me.contectmenu_blade_remove = New System.Windows.Forms.ToolStripMenuItem
+        Me.contextmenu_blade_add = New System.Windows.Forms.ToolStripMenuItem
+        Me.contextmenu_blade_remove = New System.Windows.Forms.ToolStripMenuItem
         Me.contextmenu_blade_add_model = New System.Windows.Forms.ToolStripComboBox
         Me.contextmenu_hdd = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.contextmenu_hdd_add = New System.Windows.Forms.ToolStripMenuItem
@@ -707,7 +707,7 @@ Partial Class Form_Chassis
         'contextmenu_blade
         '
         Me.contextmenu_blade.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BLADESBindingSource, "MODEL", True))
-        Me.contextmenu_blade.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contectmenu_blade_add, Me.contectmenu_blade_remove})
+        Me.contextmenu_blade.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextmenu_blade_add, Me.contextmenu_blade_remove})
         Me.contextmenu_blade.Name = "menu_blade1"
         Me.contextmenu_blade.Size = New System.Drawing.Size(162, 48)
         '
@@ -716,17 +716,17 @@ Partial Class Form_Chassis
         Me.BLADESBindingSource.DataMember = "BLADES"
         Me.BLADESBindingSource.DataSource = Me.HardwareDataSet
         '
-        'contectmenu_blade_add
+        'contextmenu_blade_add
         '
-        Me.contectmenu_blade_add.Name = "contectmenu_blade_add"
-        Me.contectmenu_blade_add.Size = New System.Drawing.Size(161, 22)
-        Me.contectmenu_blade_add.Text = "Add Module"
+        Me.contextmenu_blade_add.Name = "contextmenu_blade_add"
+        Me.contextmenu_blade_add.Size = New System.Drawing.Size(161, 22)
+        Me.contextmenu_blade_add.Text = "Add Module"
         '
-        'contectmenu_blade_remove
+        'contextmenu_blade_remove
         '
-        Me.contectmenu_blade_remove.Name = "contectmenu_blade_remove"
-        Me.contectmenu_blade_remove.Size = New System.Drawing.Size(161, 22)
-        Me.contectmenu_blade_remove.Text = "Remove Module"
+        Me.contextmenu_blade_remove.Name = "contextmenu_blade_remove"
+        Me.contextmenu_blade_remove.Size = New System.Drawing.Size(161, 22)
+        Me.contextmenu_blade_remove.Text = "Remove Module"
         '
         'contextmenu_blade_add_model
         '

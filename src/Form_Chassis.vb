@@ -92,8 +92,8 @@ Public Class Form_Chassis
         If slot > 0 Then fit_blade(slot, sender Is blade_add)
     End Sub
 
-    Private Sub contectmenu_blade_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contectmenu_blade_add.Click, contectmenu_blade_remove.Click
-        fit_blade(clicked_slot, sender Is contectmenu_blade_add)
+    Private Sub contextmenu_blade_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles contextmenu_blade_add.Click, contextmenu_blade_remove.Click
+        fit_blade(clicked_slot, sender Is contextmenu_blade_add)
     End Sub
 
     'fit the chosen disk model into as many slots as chosen from the chosen slot on, up to slot 14; or empty them

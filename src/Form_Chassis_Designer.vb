@@ -44,12 +44,8 @@ Partial Class Form_Chassis
     Friend WithEvents menu_help_help As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menu_help_online As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents contextmenu_blade As System.Windows.Forms.ContextMenuStrip
-    ''' <summary>
-    ''' Handles clauses must use these two names exactly as spelled here, with the contectmenu_
-    ''' prefix rather than the contextmenu_ prefix of the neighbouring items.
-    ''' </summary>
-    Friend WithEvents contectmenu_blade_remove As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents contectmenu_blade_add As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextmenu_blade_remove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents contextmenu_blade_add As System.Windows.Forms.ToolStripMenuItem
     ''' <summary>
     ''' A ToolStripComboBox has no Click event of its own to pick a model. The chosen model is read
     ''' from its selection, so the add item's handler depends on this box holding a selection.

@@ -40,12 +40,12 @@ Public Class ChassisTests
         Using chassis As Form_Chassis = NewChassis()
             ClickSlot(chassis.blade5)
             Assert.True(chassis.contextmenu_blade.Visible)
-            chassis.contectmenu_blade_add.PerformClick()
+            chassis.contextmenu_blade_add.PerformClick()
             Assert.Equal("CM-2S-8D", chassis.slot_blade_model(5))
             Assert.True(LooksFilled(chassis.blade5))
 
             ClickSlot(chassis.blade5)
-            chassis.contectmenu_blade_remove.PerformClick()
+            chassis.contextmenu_blade_remove.PerformClick()
             Assert.Null(chassis.slot_blade_model(5))
             Assert.False(LooksFilled(chassis.blade5))
         End Using
