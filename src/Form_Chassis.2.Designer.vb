@@ -27,7 +27,7 @@ Partial Class Form_Chassis
     Friend WithEvents ChassisPower As System.Windows.Forms.GroupBox
     Friend WithEvents systembtu As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents PwerConfiguration As System.Windows.Forms.GroupBox
+    Friend WithEvents PowerConfiguration As System.Windows.Forms.GroupBox
     Friend WithEvents psu_model As System.Windows.Forms.ComboBox
     Friend WithEvents psu_add As System.Windows.Forms.Button
     Friend WithEvents Label16 As System.Windows.Forms.Label

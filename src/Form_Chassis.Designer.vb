@@ -24,7 +24,7 @@ Partial Class Form_Chassis
         Me.calculate = New System.Windows.Forms.Button
         Me.systembtu = New System.Windows.Forms.Label
         Me.Label6 = New System.Windows.Forms.Label
-        Me.PwerConfiguration = New System.Windows.Forms.GroupBox
+        Me.PowerConfiguration = New System.Windows.Forms.GroupBox
         Me.psu_remove = New System.Windows.Forms.Button
         Me.psu_model = New System.Windows.Forms.ComboBox
         Me.POWERSUPPLYBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -161,7 +161,7 @@ Partial Class Form_Chassis
         Me.MEMORYTableAdapter = New Mod_Server_Power.hardwareDataSetTableAdapters.MEMORYTableAdapter
         Me.TxtProcessorPower2 = New System.Windows.Forms.TextBox
         Me.ChassisPower.SuspendLayout()
-        Me.PwerConfiguration.SuspendLayout()
+        Me.PowerConfiguration.SuspendLayout()
         CType(Me.POWERSUPPLYBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HardwareDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SwitchModule.SuspendLayout()
@@ -369,20 +369,20 @@ Partial Class Form_Chassis
         Me.Label6.TabIndex = 21
         Me.Label6.Text = "BTU/Hour"
         '
-        'PwerConfiguration
+        'PowerConfiguration
         '
-        Me.PwerConfiguration.Controls.Add(Me.psu_remove)
-        Me.PwerConfiguration.Controls.Add(Me.psu_model)
-        Me.PwerConfiguration.Controls.Add(Me.psu_add)
-        Me.PwerConfiguration.Controls.Add(Me.Label16)
-        Me.PwerConfiguration.Controls.Add(Me.psu_slot)
-        Me.PwerConfiguration.Controls.Add(Me.Label20)
-        Me.PwerConfiguration.Location = New System.Drawing.Point(494, 464)
-        Me.PwerConfiguration.Name = "PwerConfiguration"
-        Me.PwerConfiguration.Size = New System.Drawing.Size(492, 75)
-        Me.PwerConfiguration.TabIndex = 67
-        Me.PwerConfiguration.TabStop = False
-        Me.PwerConfiguration.Text = "Power Configurations"
+        Me.PowerConfiguration.Controls.Add(Me.psu_remove)
+        Me.PowerConfiguration.Controls.Add(Me.psu_model)
+        Me.PowerConfiguration.Controls.Add(Me.psu_add)
+        Me.PowerConfiguration.Controls.Add(Me.Label16)
+        Me.PowerConfiguration.Controls.Add(Me.psu_slot)
+        Me.PowerConfiguration.Controls.Add(Me.Label20)
+        Me.PowerConfiguration.Location = New System.Drawing.Point(494, 464)
+        Me.PowerConfiguration.Name = "PowerConfiguration"
+        Me.PowerConfiguration.Size = New System.Drawing.Size(492, 75)
+        Me.PowerConfiguration.TabIndex = 67
+        Me.PowerConfiguration.TabStop = False
+        Me.PowerConfiguration.Text = "Power Configurations"
         '
         'psu_remove
         '
@@ -1553,7 +1553,7 @@ Partial Class Form_Chassis
         Me.Controls.Add(Me.MenuStrip1)
         Me.Controls.Add(Me.ComputeModuleConfiguration)
         Me.Controls.Add(Me.PictureBox2)
-        Me.Controls.Add(Me.PwerConfiguration)
+        Me.Controls.Add(Me.PowerConfiguration)
         Me.Controls.Add(Me.SwitchModule)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.MaximizeBox = False
@@ -1563,8 +1563,8 @@ Partial Class Form_Chassis
         Me.Text = "Chassis Configuration"
         Me.ChassisPower.ResumeLayout(False)
         Me.ChassisPower.PerformLayout()
-        Me.PwerConfiguration.ResumeLayout(False)
-        Me.PwerConfiguration.PerformLayout()
+        Me.PowerConfiguration.ResumeLayout(False)
+        Me.PowerConfiguration.PerformLayout()
         CType(Me.POWERSUPPLYBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HardwareDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SwitchModule.ResumeLayout(False)
