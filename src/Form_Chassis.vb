@@ -181,7 +181,7 @@ Public Class Form_Chassis
         For slot As Integer = 1 To 14
             If slot <= 6 AndAlso slot_blade_model(slot) IsNot Nothing Then
                 input_power += calculated(slot, "Compute Module", slot_blade_model(slot), watts(db.getBlade(slot_blade_model(slot))) _
-                    + watts(db.getProcessr(slot_blade_processor(slot)), If(slot_blade_processor_quantity(slot) = 2, "POWER (W) 2", "POWER (W)")) _
+                    + watts(db.getProcessor(slot_blade_processor(slot)), If(slot_blade_processor_quantity(slot) = 2, "POWER (W) 2", "POWER (W)")) _
                     + slot_blade_memory_quantity(slot) * watts(db.getMemory(slot_blade_memory(slot))) _
                     + watts(db.getExpansion(slot_blade_mezz(slot))))
             End If

@@ -98,21 +98,21 @@ Public Class clsDatabase
     ''' Returns the first PROCESSORS row for the model, or Nothing for no match; the nested checks
     ''' reach the same result as the AndAlso form used elsewhere.
     ''' </summary>
-    Public Function getProcessr(ByVal strBladePsr As String) As DataRow
+    Public Function getProcessor(ByVal strProcessorModel As String) As DataRow
 
-        Dim dtPsr As New DataTable
+        Dim dtProcessor As New DataTable
         dbCommand = dbConn.CreateCommand
         dbCommand.CommandType = CommandType.Text
 
         dbCommand.CommandText = "SELECT * FROM [PROCESSORS] WHERE MODEL=?"
-        dbCommand.Parameters.AddWithValue("@MODEL", strBladePsr)
+        dbCommand.Parameters.AddWithValue("@MODEL", strProcessorModel)
 
         dbAdapter = New System.Data.OleDb.OleDbDataAdapter(dbCommand)
-        dbAdapter.Fill(dtPsr)
+        dbAdapter.Fill(dtProcessor)
 
-        If dtPsr.Rows.Count > 0 Then
-            If Not dtPsr.Rows(0) Is Nothing Then
-                Return dtPsr.Rows(0)
+        If dtProcessor.Rows.Count > 0 Then
+            If Not dtProcessor.Rows(0) Is Nothing Then
+                Return dtProcessor.Rows(0)
             Else
                 Return Nothing
             End If

@@ -72,7 +72,7 @@ Public Class MenuTests
             Assert.Null(catalogue.getBlade("CM-2S-12D"))
             Assert.Equal({4, 150}, {CInt(catalogue.getBlade("CM-4S-16D")("SOCKETS")), CInt(catalogue.getBlade("CM-4S-16D")("POWER (W)"))})
             Assert.Equal(18, CInt(catalogue.getHdd("HDD-600GB-10K")("POWER (W)")))
-            Assert.Equal({1, 1, 1, 1, 1}, {catalogue.getProcessr("CPU-QC-2.33"), catalogue.getMemory("DIMM-2GB"), catalogue.getEthernet("SWITCH-GBE-10P"), catalogue.getExpansion("MEZZ-GBE-2P"), catalogue.getPSU("PSU-1000W")}.Select(Function(row) CInt(row("POWER (W)"))))
+            Assert.Equal({1, 1, 1, 1, 1}, {catalogue.getProcessor("CPU-QC-2.33"), catalogue.getMemory("DIMM-2GB"), catalogue.getEthernet("SWITCH-GBE-10P"), catalogue.getExpansion("MEZZ-GBE-2P"), catalogue.getPSU("PSU-1000W")}.Select(Function(row) CInt(row("POWER (W)"))))
             catalogue.dbClose()
             Assert.Equal({"CM-2S-8D", "CM-4S-16D"}, ListedBlades(chassis))
             Assert.Equal(4, chassis.blade_processor_quantity.Items.Count)
