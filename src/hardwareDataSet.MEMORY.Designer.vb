@@ -1,157 +1,8 @@
+Option Strict Off
+Option Explicit On
+
 Partial Public Class hardwareDataSet
     Inherits Global.System.Data.DataSet
-    
-    Partial Public Class BLADESDataTable
-        Inherits Global.System.Data.DataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
-            Me.columnMODEL = MyBase.Columns("MODEL")
-            Me.columnSOCKETS = MyBase.Columns("SOCKETS")
-            Me.columnDIMM_SLOTS = MyBase.Columns("DIMM SLOTS")
-            Me.columnEXPANSION_SLOTS = MyBase.Columns("EXPANSION SLOTS")
-            Me._columnPOWER__W_ = MyBase.Columns("POWER (W)")
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitClass()
-            Me.columnMODEL = New Global.System.Data.DataColumn("MODEL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMODEL)
-            Me.columnSOCKETS = New Global.System.Data.DataColumn("SOCKETS", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSOCKETS)
-            Me.columnDIMM_SLOTS = New Global.System.Data.DataColumn("DIMM SLOTS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDIMM_SLOTS)
-            Me.columnEXPANSION_SLOTS = New Global.System.Data.DataColumn("EXPANSION SLOTS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEXPANSION_SLOTS)
-            Me._columnPOWER__W_ = New Global.System.Data.DataColumn("POWER (W)", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me._columnPOWER__W_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnPOWER__W_")
-            Me._columnPOWER__W_.ExtendedProperties.Add("Generator_UserColumnName", "POWER (W)")
-            MyBase.Columns.Add(Me._columnPOWER__W_)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnMODEL}, true))
-            Me.columnMODEL.AllowDBNull = false
-            Me.columnMODEL.Unique = true
-            Me.columnMODEL.MaxLength = 50
-            Me.columnDIMM_SLOTS.MaxLength = 50
-            Me.columnEXPANSION_SLOTS.MaxLength = 50
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function NewBLADESRow() As BLADESRow
-            Return CType(Me.NewRow,BLADESRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New BLADESRow(builder)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(BLADESRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            If (Not (Me.BLADESRowChangedEvent) Is Nothing) Then
-                RaiseEvent BLADESRowChanged(Me, New BLADESRowChangeEvent(CType(e.Row,BLADESRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            If (Not (Me.BLADESRowChangingEvent) Is Nothing) Then
-                RaiseEvent BLADESRowChanging(Me, New BLADESRowChangeEvent(CType(e.Row,BLADESRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            If (Not (Me.BLADESRowDeletedEvent) Is Nothing) Then
-                RaiseEvent BLADESRowDeleted(Me, New BLADESRowChangeEvent(CType(e.Row,BLADESRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            If (Not (Me.BLADESRowDeletingEvent) Is Nothing) Then
-                RaiseEvent BLADESRowDeleting(Me, New BLADESRowChangeEvent(CType(e.Row,BLADESRow), e.Action))
-            End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub RemoveBLADESRow(ByVal row As BLADESRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As hardwareDataSet = New hardwareDataSet()
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "BLADESDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Try 
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
-            End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
-    End Class
     
     '''<summary>
     '''Represents the strongly named DataTable class.
@@ -469,127 +320,188 @@ Partial Public Class hardwareDataSet
     End Class
     
     '''<summary>
-    '''Represents the strongly named DataTable class.
+    '''Represents strongly named DataRow class.
     '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class PROCESSORSDataTable
-        Inherits Global.System.Data.DataTable
-        Implements Global.System.Collections.IEnumerable
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class MEMORYRow
+        Inherits Global.System.Data.DataRow
         
-        Private columnMODEL As Global.System.Data.DataColumn
-        
-        Private _columnSPEED__GHz_ As Global.System.Data.DataColumn
-        
-        Private _columnSPEED__GHz_1 As Global.System.Data.DataColumn
-        
-        Private _columnPOWER__W_ As Global.System.Data.DataColumn
-        
-        Private columnCORE As Global.System.Data.DataColumn
-        
-        Private columnTYPE As Global.System.Data.DataColumn
-        
-        Private _columnPOWER__W__2 As Global.System.Data.DataColumn
+        Private tableMEMORY As MEMORYDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "PROCESSORS"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableMEMORY = CType(Me.Table,MEMORYDataTable)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
+        Public Property MODEL() As String
+            Get
+                Return CType(Me(Me.tableMEMORY.MODELColumn),String)
+            End Get
+            Set
+                Me(Me.tableMEMORY.MODELColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _SIZE__MB_() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMEMORY._SIZE__MB_Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SIZE (MB)' in table 'MEMORY' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMEMORY._SIZE__MB_Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _SPEED__MHz_() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMEMORY._SPEED__MHz_Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SPEED (MHz)' in table 'MEMORY' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMEMORY._SPEED__MHz_Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _IDLE_POWER__W_() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMEMORY._IDLE_POWER__W_Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IDLE POWER (W)' in table 'MEMORY' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMEMORY._IDLE_POWER__W_Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property _POWER__W_() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMEMORY._POWER__W_Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'POWER (W)' in table 'MEMORY' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMEMORY._POWER__W_Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Revision() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMEMORY.RevisionColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Revision' in table 'MEMORY' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMEMORY.RevisionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Is_SIZE__MB_Null() As Boolean
+            Return Me.IsNull(Me.tableMEMORY._SIZE__MB_Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set_SIZE__MB_Null()
+            Me(Me.tableMEMORY._SIZE__MB_Column) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
+        Public Function Is_SPEED__MHz_Null() As Boolean
+            Return Me.IsNull(Me.tableMEMORY._SPEED__MHz_Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub Set_SPEED__MHz_Null()
+            Me(Me.tableMEMORY._SPEED__MHz_Column) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property MODELColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMODEL
-            End Get
-        End Property
+        Public Function Is_IDLE_POWER__W_Null() As Boolean
+            Return Me.IsNull(Me.tableMEMORY._IDLE_POWER__W_Column)
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property _SPEED__GHz_Column() As Global.System.Data.DataColumn
-            Get
-                Return Me._columnSPEED__GHz_
-            End Get
-        End Property
+        Public Sub Set_IDLE_POWER__W_Null()
+            Me(Me.tableMEMORY._IDLE_POWER__W_Column) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property _SPEED__GHz_1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me._columnSPEED__GHz_1
-            End Get
-        End Property
+        Public Function Is_POWER__W_Null() As Boolean
+            Return Me.IsNull(Me.tableMEMORY._POWER__W_Column)
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property _POWER__W_Column() As Global.System.Data.DataColumn
-            Get
-                Return Me._columnPOWER__W_
-            End Get
-        End Property
+        Public Sub Set_POWER__W_Null()
+            Me(Me.tableMEMORY._POWER__W_Column) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property COREColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCORE
-            End Get
-        End Property
+        Public Function IsRevisionNull() As Boolean
+            Return Me.IsNull(Me.tableMEMORY.RevisionColumn)
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property TYPEColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTYPE
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property _POWER__W__2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me._columnPOWER__W__2
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As PROCESSORSRow
-            Get
-                Return CType(Me.Rows(index),PROCESSORSRow)
-            End Get
-        End Property
-        
-        Public Event PROCESSORSRowChanging As PROCESSORSRowChangeEventHandler
-        
+        Public Sub SetRevisionNull()
+            Me(Me.tableMEMORY.RevisionColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class MEMORYRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As MEMORYRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As MEMORYRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            ' Stores a reference to the row itself; later edits to the row are visible through
+            ' Row.
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As MEMORYRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                ' Tells the handler whether the row was added, changed, deleted and so on, which
+                ' decides whether its values can still be read.
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub MEMORYRowChangeEventHandler(ByVal sender As Object, ByVal e As MEMORYRowChangeEvent)
     
 End Class
