@@ -1,5 +1,5 @@
 ''' <summary>
-''' The main window's start, and the jobs that fill and empty the chassis's slots.
+''' The main window's start, and the controls that fill and empty the chassis's slots.
 ''' </summary>
 Public Class ChassisTests
 
